@@ -19,25 +19,24 @@ Public Class JobTests
         End Try
     End Sub
 
-    ' Mono's launcher drops the unquoted backslashes, so levels\foo\bitmaps arrives as levelsfoobitmaps.
     <Fact>
     Public Sub ConvertRunsBitmaps()
-        Assert.Equal("tool.exe bitmaps levelsfoobitmaps", Run("Button1", "tiffTxt", "foo"))
+        Assert.Equal("tool.exe bitmaps levels\foo\bitmaps", Run("Button1", "tiffTxt", "foo"))
     End Sub
 
     <Fact>
     Public Sub BuildItRunsStructure()
-        Assert.Equal("tool.exe structure levelsfoo foo", Run("Button3", "structureTxt", "foo"))
+        Assert.Equal("tool.exe structure levels\foo foo", Run("Button3", "structureTxt", "foo"))
     End Sub
 
     <Fact>
     Public Sub ProcessRunsLightmaps()
-        Assert.Equal("tool.exe lightmaps levelsfoofoo foo 0 0.5", Run("Button4", "lightmapsTxt", "foo", "intensityTxt", "0.5"))
+        Assert.Equal("tool.exe lightmaps levels\foo\foo foo 0 0.5", Run("Button4", "lightmapsTxt", "foo", "intensityTxt", "0.5"))
     End Sub
 
     <Fact>
     Public Sub ConstructMapRunsBuildCacheFile()
-        Assert.Equal("tool.exe build-cache-file levelsfoofoo", Run("Button5", "mapTxt", "foo"))
+        Assert.Equal("tool.exe build-cache-file levels\foo\foo", Run("Button5", "mapTxt", "foo"))
     End Sub
 
     <Fact>
