@@ -1,7 +1,5 @@
 Public Class form
-    Dim toolProcess As Process
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        toolProcess = New Process
         ' Only an empty box is rejected; the name is passed on in quotes.
         If tiffTxt.Text = "" Then
             MsgBox("Please enter a name!")
@@ -16,7 +14,6 @@ Public Class form
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        toolProcess = New Process
         If structureTxt.Text = "" Then
             MsgBox("Please enter a name!")
             Exit Sub
@@ -26,7 +23,6 @@ Public Class form
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        toolProcess = New Process
         If intensityTxt.Text = "" Then
             MsgBox("Enter an Intensity Value!")
             Exit Sub
@@ -45,7 +41,6 @@ Public Class form
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        toolProcess = New Process
         If mapTxt.Text = "" Then
             MsgBox("Please enter a name!")
             Exit Sub
@@ -59,7 +54,6 @@ Public Class form
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        toolProcess = New Process
         Process.Start("notepad.exe", "readme.txt")?.Dispose()
     End Sub
 End Class
