@@ -19,7 +19,7 @@ Public Class form
             Exit Sub
         End If
         ' Name "foo" gives structure "levels\foo" "foo".
-        Process.Start("tool.exe", "structure" + " " + """levels\" + structureTxt.Text + """ """ + structureTxt.Text + """")?.Dispose()
+        Process.Start("tool.exe", "structure ""levels\" + structureTxt.Text + """ """ + structureTxt.Text + """")?.Dispose()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -37,7 +37,7 @@ Public Class form
             Exit Sub
         End If
         ' Name "foo" with intensity 0.5 gives lightmaps "levels\foo\foo" "foo" 0 0.5.
-        Process.Start("tool.exe", "lightmaps" + " " + """levels\" + lightmapsTxt.Text + "\" + lightmapsTxt.Text + """ """ + lightmapsTxt.Text + """ 0" + " " + intensityTxt.Text + "")?.Dispose()
+        Process.Start("tool.exe", "lightmaps ""levels\" + lightmapsTxt.Text + "\" + lightmapsTxt.Text + """ """ + lightmapsTxt.Text + """ 0 " + intensityTxt.Text)?.Dispose()
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -46,7 +46,7 @@ Public Class form
             Exit Sub
         End If
         ' Name "foo" gives build-cache-file "levels\foo\foo".
-        Process.Start("tool.exe", "build-cache-file" + " " + """levels\" + mapTxt.Text + "\" + mapTxt.Text + """")?.Dispose()
+        Process.Start("tool.exe", "build-cache-file ""levels\" + mapTxt.Text + "\" + mapTxt.Text + """")?.Dispose()
     End Sub
 
     Private Sub form_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
